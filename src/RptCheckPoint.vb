@@ -1,0 +1,3 @@
+Public Class RptCheckPoint
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

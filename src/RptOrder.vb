@@ -1,0 +1,3 @@
+Public Class RptOrder
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class RptOrderDoc
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class RptProduct
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

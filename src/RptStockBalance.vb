@@ -1,0 +1,3 @@
+Public Class RptStockBalance
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class RptStockBalanceCheck
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class RptType
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class
