@@ -14,4 +14,15 @@ Public Class MainMenuTests
                 Assert.Equal("0000000", Forms.FrmSetting.UserId())
             End Sub)
     End Sub
+
+    <Fact> Public Sub WithoutARegistrationTheMenuAsksForItAndPrintIsRefused()
+        Run(Sub()
+                Sql("delete from register")
+                MainMenu.BtnType.PerformClick()
+                Assert.Equal("ตรวจสอบการลงทะเบียน", MainMenu.FullName.Text)
+                Assert.Equal("", Forms.FrmSetting.UserId())
+                Forms.FrmType.MenuPrint.PerformClick()
+                Assert.Empty(MainMenu.Panel2.Controls)
+            End Sub)
+    End Sub
 End Class

@@ -133,6 +133,23 @@ Public Module Program
         Db.MyTool.Close()
     End Function
 
+    ''' <summary>The report that FrmReports shows inside the main menu.</summary>
+    Public Function ShownReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Assert.Contains(Forms.FrmReports, MainMenu.Panel2.Controls.Cast(Of Control)())
+        Return Forms.FrmReports.CrystalReportViewer1.ReportSource
+    End Function
+
+    ''' <summary>A product, and a document of the given type moving it in or out on a dd/MM/yyyy date.</summary>
+    Public Sub Move(ByVal IdDoc As String, ByVal DocDate As String, ByVal Code As String, ByVal UnitIn As Double, ByVal UnitPrice As Double, ByVal UnitOut As Double)
+        If Sql("select count(*) from products where codeProduct=?", Code) = 0 Then
+            Sql("insert into products(codeProduct,idType,nameProduct,checkPoint,unitProduct) values(?,'001',?,0,'รีม')", Code, "กระดาษ " & Code)
+        End If
+        If Sql("select count(*) from stockDocument where idDoc=?", IdDoc) = 0 Then
+            Sql("insert into stockDocument(idDoc,docDate,typeDoc,docRef,nameRef,detailDoc) values(?,?,?,'บค','สมชาย ใจดี','')", IdDoc, DocDate, If(UnitOut > 0, "จ่าย", "รับ"))
+        End If
+        Sql("insert into stockProduct(idDoc,codeProduct,unitIn,unitPrice,unitOut) values(?,?,?,?,?)", IdDoc, Code, UnitIn, UnitPrice, UnitOut)
+    End Sub
+
     ''' <summary>The cells of a grid, row by row, as text joined by "|".</summary>
     Public Function Rows(ByVal Grid As DataGridView) As String()
         Return Grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)))).ToArray()

@@ -1,0 +1,14 @@
+#!/bin/bash
+# Installs what is needed, builds easystock2022 and runs its tests, on Xvfb where there is no screen.
+set -e
+cd "$(dirname "$0")"
+bash setup.sh
+if [ -z "$DISPLAY" ]; then
+    for n in $(seq 90 120); do [ -e /tmp/.X$n-lock ] || break; done
+    Xvfb :$n -screen 0 1280x800x24 > /dev/null 2>&1 &
+    XVFB=$!
+    trap 'kill $XVFB' EXIT
+    export DISPLAY=:$n
+    sleep 1
+fi
+MONO_IOMAP=all dotnet test tests/easystock2022.Tests
