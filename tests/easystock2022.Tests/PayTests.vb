@@ -56,11 +56,15 @@ Public Class PayTests
                 AddLine(F, "P001", "3")
                 Answer("Yes")
                 F.MenuSave.PerformClick()
-                Assert.Equal("จ่าย|บค 1/2569|สมหญิง", String.Join("|", Sql("select typeDoc from stockDocument where idDoc='PA00000001'"), Sql("select docRef from stockDocument where idDoc='PA00000001'"), Sql("select nameRef from stockDocument where idDoc='PA00000001'")))
-                Assert.Equal(Today, Sql("select docDate from stockDocument where idDoc='PA00000001'"))
-                Assert.Equal(3.0, Sql("select unitOut from stockProduct where idDoc='PA00000001' and codeProduct='P001'"))
                 Assert.False(F.MenuSave.Enabled)
                 Assert.True(F.MenuPrint.Enabled)
+                Assert.Equal("จ่าย", Sql("select typeDoc from stockDocument where idDoc='PA00000001'"))
+                F.MenuRefresh.PerformClick()
+                F.DateTimePicker1.Value = New Date(2026, 1, 1)
+                F.ShowData("PA00000001")
+                Assert.Equal("บค 1/2569|สมหญิง", F.TxtDocRef.Text & "|" & F.TxtNameRef.Text)
+                Assert.Equal(Today, F.DateTimePicker1.Value.Date)
+                Assert.Equal({"P001|กระดาษ P001|3.00|รีม"}, Rows(F.GridView1))
             End Sub)
     End Sub
 

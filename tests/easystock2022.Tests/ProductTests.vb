@@ -23,8 +23,12 @@ Public Class ProductTests
                 F.TxtCheck.Text = "5"
                 Answer("Yes")
                 F.MenuSave.PerformClick()
-                Assert.Equal("001|กระดาษ A4|5|รีม", String.Join("|", Sql("select idType from products"), Sql("select nameProduct from products"), Sql("select checkPoint from products"), Sql("select unitProduct from products")))
+                F.MenuRefresh.PerformClick()
+                Answer("%")
+                F.Button4.PerformClick()
                 Assert.Equal({"P001|กระดาษ A4|5|รีม"}, Rows(F.GridView1))
+                CellClick(F.GridView1, 0)
+                Assert.Equal("001 : กระดาษ", F.CmbType.Text)
             End Sub)
     End Sub
 

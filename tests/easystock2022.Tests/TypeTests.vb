@@ -16,9 +16,11 @@ Public Class TypeTests
                 F.TxtTypeName.Text = "กระดาษ"
                 Answer("Yes")
                 F.MenuSave.PerformClick()
-                Assert.Equal("กระดาษ", Sql("select type_name from product_type where type_id='001'"))
-                Assert.Equal({"001|กระดาษ"}, Rows(F.GridView1))
                 Assert.Equal("002", F.TxtTypeId.Text)
+                F.MenuRefresh.PerformClick()
+                Answer("%")
+                F.Button4.PerformClick()
+                Assert.Equal({"001|กระดาษ"}, Rows(F.GridView1))
             End Sub)
     End Sub
 
