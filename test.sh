@@ -11,4 +11,6 @@ if [ -z "$DISPLAY" ]; then
     export DISPLAY=:$n
     sleep 1
 fi
+# Text reaches the database through unixODBC as UTF-8, which needs a UTF-8 locale.
+export LC_ALL=C.UTF-8
 MONO_IOMAP=all dotnet test tests/easystock2022.Tests
