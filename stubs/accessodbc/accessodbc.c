@@ -7,7 +7,6 @@
  *     'YYYY-MM-DD HH:MM:SS' text, which compares rightly with the dates SQLite stores.
  */
 #define _GNU_SOURCE
-#include <ctype.h>
 #include <dlfcn.h>
 #include <stdio.h>
 #include <stdlib.h>
@@ -30,7 +29,8 @@ SQLRETURN SQL_API SQLDriverConnect(SQLHDBC dbc, SQLHWND window, SQLCHAR *in, SQL
 {
     driver_connect_fn next = (driver_connect_fn)dlsym(RTLD_NEXT, "SQLDriverConnect");
     size_t length = text_length(in, in_length);
-    char *text = malloc(length + 16);
+    /* Each 4-character "Dbq=" grows to the 9 characters of "Database=". */
+    char *text = malloc(length * 3 + 1);
     size_t i = 0, j = 0;
     int in_dbq = 0;
 
@@ -75,7 +75,8 @@ static char *access_to_sqlite(const SQLCHAR *sql, SQLINTEGER sql_length)
 {
     size_t length = text_length(sql, sql_length);
     const char *text = (const char *)sql;
-    char *out = malloc(length * 2 + 32);
+    /* The shortest literal, #1/1/1#, grows from 7 to 21 characters. */
+    char *out = malloc(length * 3 + 1);
     size_t i = 0, j = 0, used;
     char quote = 0;
 
