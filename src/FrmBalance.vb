@@ -59,8 +59,8 @@ Public Class FrmBalance
     End Sub
 
     ''' <summary>
-    ''' Returns 0 on any query error, so that product's balance is taken as zero with no message
-    ''' shown.
+    ''' A query or conversion error closes Conn2 and is passed on to MenuSearch_Click, which
+    ''' reports it.
     ''' </summary>
     Function SumUnitIn(ByVal Myid) As Object
         ' The # literal takes month/day/year. Adding 23:59:59 counts documents from any time on
@@ -81,7 +81,8 @@ Public Class FrmBalance
             Conn2.Reader.Close()
             Conn2.MyTool.Close()
         Catch ex As Exception
-            Result = 0
+            Conn2.MyTool.Close()
+            Throw
         End Try
         Return Result
     End Function
@@ -102,7 +103,8 @@ Public Class FrmBalance
             Conn2.Reader.Close()
             Conn2.MyTool.Close()
         Catch ex As Exception
-            Result = 0
+            Conn2.MyTool.Close()
+            Throw
         End Try
         Return Result
     End Function
@@ -123,13 +125,22 @@ Public Class FrmBalance
             Conn2.Reader.Close()
             Conn2.MyTool.Close()
         Catch ex As Exception
-            Result = 0.0
+            Conn2.MyTool.Close()
+            Throw
         End Try
         Return Result
     End Function
 
     Private Sub MenuSearch_Click(sender As Object, e As EventArgs) Handles MenuSearch.Click
-        Balance()
+        ' A failed total leaves the grid incomplete, so it can't be saved.
+        Try
+            Balance()
+        Catch ex As Exception
+            Conn1.MyTool.Close()
+            MenuSave.Enabled = False
+            MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
+            Return
+        End Try
         ' Locks the cut-off date so that the saved quantities match the date they were totalled
         ' for. Save is enabled only after a search.
         DateTimePicker1.Enabled = False
@@ -145,7 +156,7 @@ Public Class FrmBalance
             & "values(?,?,'รับ',?,?,?)", Conn1.MyTool)
             Cmd1.Parameters.AddWithValue("@idDoc", TxtIdDoc.Text)
             ' The new document is dated from DateTimePicker2, not from the cut-off date.
-            Cmd1.Parameters.AddWithValue("@docDate", Format(DateTimePicker2.Value, "dd/MM/yyyy"))
+            Cmd1.Parameters.AddWithValue("@docDate", DateTimePicker2.Value.Date)
             Cmd1.Parameters.AddWithValue("@docRef", TxtIdDocRef.Text)
             Cmd1.Parameters.AddWithValue("@nameRef", TxtNameRef.Text)
             Cmd1.Parameters.AddWithValue("@detailDoc", TxtDetailDoc.Text)
@@ -164,6 +175,7 @@ Public Class FrmBalance
                     ' The average cost from Balance becomes the unit price of the opening stock.
                     Cmd2.Parameters.AddWithValue("@unitPrice", GridView1.Rows(SqlNum).Cells(4).Value)
                     Conn1.Reader = Cmd2.ExecuteReader
+                    Conn1.Reader.Close()
                 End If
                 SqlNum = SqlNum + 1
             Loop
@@ -172,27 +184,34 @@ Public Class FrmBalance
             MsgBox("บันทึกข้อมูลการยกยอดเรียบร้อยแล้ว", vbInformation, "ยืนยัน")
             FormNew()
         Catch ex As Exception
+            Conn1.MyTool.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
         End Try
     End Sub
-    Private Sub DeleteData()
+    ''' <summary>
+    ''' Removes the stock documents up to the end of the cut-off day, the ones in the computed
+    ''' totals, and then their lines. Movements after the cut-off stay. False when a delete failed.
+    ''' </summary>
+    Private Function DeleteData() As Boolean
         Try
             Conn1.MyConnect()
-            ' Removes every stock document and line, including movements dated after the cut-off.
-            ' Those movements are not in the computed totals.
-            Dim Cmd1 As New OdbcCommand("delete from stockDocument", Conn1.MyTool)
+            Dim Cmd1 As New OdbcCommand("delete from stockDocument where docDate<=?", Conn1.MyTool)
+            Cmd1.Parameters.AddWithValue("@docDate", DateTimePicker1.Value.Date.AddDays(1).AddSeconds(-1))
             Conn1.Reader = Cmd1.ExecuteReader
             Conn1.Reader.Close()
             Conn1.MyTool.Close()
             Conn1.MyConnect()
-            Dim Cmd2 As New OdbcCommand("delete from stockProduct", Conn1.MyTool)
+            Dim Cmd2 As New OdbcCommand("delete from stockProduct where idDoc not in (select idDoc from stockDocument)", Conn1.MyTool)
             Conn1.Reader = Cmd2.ExecuteReader
             Conn1.Reader.Close()
             Conn1.MyTool.Close()
+            Return True
         Catch ex As Exception
+            Conn1.MyTool.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub MenuSave_Click(sender As Object, e As EventArgs) Handles MenuSave.Click
         Dim Msg As String
@@ -211,10 +230,10 @@ Public Class FrmBalance
                & "(ข้อมูลบางส่วนอาจถูกลบทิ้งอย่างถาวร)", 48, "คำเตือน")
         Msg = MsgBox("ยืนยันการบันทึกข้อมูล", vbYesNoCancel, "ยืนยัน")
         ' 6 is vbYes. No and Cancel leave the data untouched. The delete comes first, and the
-        ' insert takes its values from the grid, not from the deleted rows.
+        ' insert takes its values from the grid, not from the deleted rows; it runs only when the
+        ' delete went through.
         If Msg = 6 Then
-            DeleteData()
-            InsertData()
+            If DeleteData() Then InsertData()
         End If
     End Sub
 

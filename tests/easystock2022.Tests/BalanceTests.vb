@@ -16,6 +16,12 @@ Public Class BalanceTests
                 Assert.Equal("84.00", F.SumOfAll.Text)
                 Assert.False(F.DateTimePicker1.Enabled)
                 Assert.True(F.MenuSave.Enabled)
+
+                ' A line that can't be totalled is reported, and the incomplete grid can't be saved.
+                Sql("update stockProduct set unitIn=NULL where idDoc='PO00000002'")
+                F.MenuSearch.PerformClick()
+                Assert.StartsWith("กรุณาตรวจสอบ ", Assert.Single(Dialogs))
+                Assert.False(F.MenuSave.Enabled)
             End Sub)
     End Sub
 
