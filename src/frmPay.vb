@@ -12,7 +12,10 @@ Public Class FrmPay
     Dim DbConn As New conn
     Dim Conn2 As New conn
 
-    Public Sub InsertData()
+    ''' <summary>
+    ''' Saves the slip's header and lines; False when the save failed.
+    ''' </summary>
+    Public Function InsertData() As Boolean
         Dim Cmd As OdbcCommand
         Dim i As Integer
         Try
@@ -40,15 +43,19 @@ Public Class FrmPay
                 Cmd2.Parameters.AddWithValue("@codeProduct", CStr(GridView1.Rows(i).Cells(0).Value))
                 Cmd2.Parameters.AddWithValue("@unitOut", CDbl(GridView1.Rows(i).Cells(2).Value))
                 DbConn.Reader = Cmd2.ExecuteReader
+                DbConn.Reader.Close()
                 i += 1
             End While
             DbConn.Reader.Close()
             DbConn.MyTool.Close()
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งเตือน")
+            Return True
         Catch ex As Exception
+            DbConn.MyTool.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
+            Return False
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Rewrites the slip header, then replaces all of its lines with the current grid rows.
@@ -84,12 +91,14 @@ Public Class FrmPay
                 Cmd2.Parameters.AddWithValue("@codeProduct", CStr(GridView1.Rows(i).Cells(0).Value))
                 Cmd2.Parameters.AddWithValue("@unitOut", CDbl(GridView1.Rows(i).Cells(2).Value))
                 DbConn.Reader = Cmd2.ExecuteReader
+                DbConn.Reader.Close()
                 i += 1
             End While
             DbConn.Reader.Close()
             DbConn.MyTool.Close()
             MsgBox("แก้ไขข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "ยืนยัน")
         Catch ex As Exception
+            DbConn.MyTool.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
         End Try
     End Sub
@@ -115,6 +124,7 @@ Public Class FrmPay
             MsgBox("ลบข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
+            DbConn.MyTool.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
         End Try
     End Sub
@@ -160,6 +170,7 @@ Public Class FrmPay
         Catch ex As Exception
             ' With no withdrawal slip, reading the empty result throws, so the sequence starts
             ' here.
+            DbConn.MyTool.Close()
             NewId = "PA00000001"
         End Try
         Return NewId
@@ -454,7 +465,7 @@ Public Class FrmPay
 
         Select Case MsgBox("ยืนยันการบันทึกข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน")
             Case vbYes
-                InsertData()
+                If Not InsertData() Then Exit Sub
                 MenuSave.Enabled = False
                 MenuDel.Enabled = True
                 MenuUpdate.Enabled = True
@@ -545,9 +556,9 @@ Public Class FrmPay
         ' Built as month/day/year plus " 23:59:59" inside #...#, so month 3, day 5 gives "3/5/"
         ' with the year and the last second of that day, and the whole day is included.
         Dim mydateFormat As String = DateTimePicker1.Value.Month & "/" & DateTimePicker1.Value.Day & "/" & DateTimePicker1.Value.Year & " 23:59:59"
-        Dim UnitTotalOut As Integer = 0
-        Dim UnitSumIn As Integer = 0
-        Dim UnitSumOut As Integer = 0
+        Dim UnitTotalOut As Double = 0
+        Dim UnitSumIn As Double = 0
+        Dim UnitSumOut As Double = 0
         Conn2.MyConnect()
         Try
             Dim Sql = "SELECT stockDocument.docDate, stockProduct.codeProduct, stockProduct.unitIn, stockProduct.unitPrice, stockProduct.unitOut FROM stockProduct INNER JOIN stockDocument ON stockProduct.idDoc = stockDocument.idDoc WHERE (((stockProduct.codeProduct)=?)) AND ((stockDocument.docDate)<=#" & mydateFormat & "#)"
@@ -563,6 +574,7 @@ Public Class FrmPay
             Conn2.MyTool.Close()
 
         Catch ex As Exception
+            Conn2.MyTool.Close()
             UnitTotalOut = 0
         End Try
         Return UnitTotalOut
@@ -602,6 +614,8 @@ Public Class FrmPay
         ' Only the quantity column (index 2) is editable. The others are read-only in the
         ' designer.
         If GridView1.CurrentCell.ColumnIndex = 2 Then
+            ' The grid reuses its editing box, so the handler is taken off before it is added.
+            RemoveHandler DirectCast(e.Control, TextBox).KeyPress, AddressOf KeyPress_decimal
             AddHandler DirectCast(e.Control, TextBox).KeyPress, AddressOf KeyPress_decimal
         End If
 
