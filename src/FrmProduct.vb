@@ -11,7 +11,8 @@ Public Class FrmProduct
 
     ''' <summary>
     ''' Index of the last clicked grid row, held as text and converted when EditGrid and DelGrid use
-    ''' it as a row index.
+    ''' it as a row index. A search that refills the grid moves it to the loaded product's row, or
+    ''' empties it when that row is not among the results.
     ''' </summary>
     Public SelectRow As String
 
@@ -49,6 +50,7 @@ Public Class FrmProduct
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
+            DbConn.MyTool.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
         End Try
     End Sub
@@ -84,6 +86,7 @@ Public Class FrmProduct
             MsgBox("แก้ไขข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
+            DbConn.MyTool.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
         End Try
     End Sub
@@ -102,12 +105,13 @@ Public Class FrmProduct
             DbConn.Reader.Close()
             DbConn.MyTool.Close()
 
-            ' DelGrid removes the row picked by the last CellClick, so that row must still be the
-            ' one whose code was just deleted.
+            ' DelGrid removes the loaded product's row, picked by the last CellClick or found again
+            ' by a later search.
             DelGrid()
             MsgBox("ลบข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
+            DbConn.MyTool.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
         End Try
     End Sub
@@ -153,6 +157,8 @@ Public Class FrmProduct
         With GridView1
             '===ล้าง grid เดิมด้วยเด้อ ===
             .Rows.Clear()
+            ' SelectRow follows the loaded product into the new rows, or points at none.
+            SelectRow = ""
             '=== วนเพิ่มข้อมูลใน grid ตามจำนวน record ====
             Do Until DbConn.Reader.Read = False
                 '=== เพิ่มจำนวน row ===
@@ -164,6 +170,7 @@ Public Class FrmProduct
                 .Rows(i).Cells(1).Value = DbConn.Reader.Item("nameProduct")
                 .Rows(i).Cells(2).Value = DbConn.Reader.Item("checkPoint")
                 .Rows(i).Cells(3).Value = DbConn.Reader.Item("unitProduct")
+                If .Rows(i).Cells(0).Value = TxtIdProduct.Text Then SelectRow = i
                 i += 1
             Loop
 
@@ -231,10 +238,11 @@ Public Class FrmProduct
     End Sub
 
     Private Sub DelGrid()
-        GridView1.Rows.RemoveAt(SelectRow)
+        If SelectRow <> "" Then GridView1.Rows.RemoveAt(SelectRow)
     End Sub
 
     Private Sub EditGrid()
+        If SelectRow = "" Then Exit Sub
         With GridView1
             .Rows(SelectRow).Cells(0).Value = TxtIdProduct.Text
             .Rows(SelectRow).Cells(1).Value = TxtNameProduct.Text
@@ -338,6 +346,7 @@ Public Class FrmProduct
             DbConn.MyTool.Close()
 
         Catch ex As Exception
+            DbConn.MyTool.Close()
             ShowName = ""
         End Try
     End Function
@@ -357,6 +366,7 @@ Public Class FrmProduct
             DbConn.MyTool.Close()
 
         Catch ex As Exception
+            DbConn.MyTool.Close()
             ShowTextUnit = ""
         End Try
     End Function
@@ -379,6 +389,7 @@ Public Class FrmProduct
             DbConn.MyTool.Close()
 
         Catch ex As Exception
+            DbConn.MyTool.Close()
             ShowPrice = "0.00"
         End Try
 
@@ -529,7 +540,12 @@ Public Class FrmProduct
             ' values, including idType, which the grid does not hold.
             MyCommand.Parameters.AddWithValue("?", GridView1.Rows(e.RowIndex).Cells(0).Value)
             DbConn.Reader = MyCommand.ExecuteReader
-            DbConn.Reader.Read()
+            ' A row whose record is gone loads nothing.
+            If Not DbConn.Reader.Read() Then
+                DbConn.Reader.Close()
+                DbConn.MyTool.Close()
+                Exit Sub
+            End If
 
             TxtIdProduct.Text = DbConn.Reader.Item("codeProduct")
             TxtNameProduct.Text = DbConn.Reader.Item("nameProduct")

@@ -48,6 +48,7 @@ Public Class FrmType
             FormNew()
             TxtTypeId.Text = AutoId()
         Catch ex As Exception
+            DbConn.MyTool.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
         End Try
     End Sub
@@ -88,6 +89,7 @@ Public Class FrmType
             MsgBox("แก้ไขข้อมูลเรียบร้อยแล้ว", vbInformation, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
+            DbConn.MyTool.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
         End Try
     End Sub
@@ -107,6 +109,7 @@ Public Class FrmType
             MsgBox("ลบข้อมูลเรียบร้อยแล้ว", vbInformation, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
+            DbConn.MyTool.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
         End Try
     End Sub
@@ -136,12 +139,15 @@ Public Class FrmType
         DbConn.Reader = Comm.ExecuteReader()
         With GridView1
             .Rows.Clear()
+            ' SelectRow follows the loaded type into the new rows, or points at none.
+            SelectRow = ""
             While (DbConn.Reader.Read())
                 ' Rows are added one at a time and i tracks the new row, because the grid has no
                 ' data source bound to it.
                 .RowCount = .RowCount + 1
                 .Rows(i).Cells(0).Value = DbConn.Reader("type_id")
                 .Rows(i).Cells(1).Value = DbConn.Reader("type_name")
+                If .Rows(i).Cells(0).Value = TxtTypeId.Text Then SelectRow = i
 
                 i = i + 1
             End While
@@ -181,8 +187,9 @@ Public Class FrmType
         Try
             DbConn.MyConnect()
             Dim Sql As String
-            ' Only the first row is read, so the descending order is what makes it the highest id.
-            Sql = "select *from product_type order by type_id desc"
+            ' Only the first row is read, so the descending numeric order is what makes it the
+            ' highest id, "1000" above "999".
+            Sql = "select *from product_type order by type_id+0 desc"
             Dim Comm As New OdbcCommand(Sql, DbConn.MyTool)
             DbConn.Reader = Comm.ExecuteReader()
             DbConn.Reader.Read()
@@ -193,6 +200,7 @@ Public Class FrmType
             DbConn.Reader.Close()
             DbConn.MyTool.Close()
         Catch ex As Exception
+            DbConn.MyTool.Close()
             TypeId = "001"
         End Try
         Return TypeId
@@ -221,11 +229,12 @@ Public Class FrmType
         End With
     End Sub
     Private Sub DelGrid()
-        ' SelectRow holds the row index set by the last CellClick; the grid row it points to is
-        ' the one removed here.
-        GridView1.Rows.RemoveAt(SelectRow)
+        ' SelectRow holds the row index set by the last CellClick, or by a search that refilled the
+        ' grid; the grid row it points to is the one removed here.
+        If SelectRow <> "" Then GridView1.Rows.RemoveAt(SelectRow)
     End Sub
     Private Sub EditGrid()
+        If SelectRow = "" Then Exit Sub
         With GridView1
             .Rows(SelectRow).Cells(0).Value = TxtTypeId.Text
             .Rows(SelectRow).Cells(1).Value = TxtTypeName.Text
@@ -250,7 +259,12 @@ Public Class FrmType
             ' from the grid cells.
             Comm.Parameters.AddWithValue("@type_id", GridView1.Rows(e.RowIndex).Cells(0).Value)
             DbConn.Reader = Comm.ExecuteReader()
-            DbConn.Reader.Read()
+            ' A row whose record is gone loads nothing.
+            If Not DbConn.Reader.Read() Then
+                DbConn.Reader.Close()
+                DbConn.MyTool.Close()
+                Exit Sub
+            End If
 
             TxtTypeId.Text = DbConn.Reader("type_id")
             TxtTypeName.Text = DbConn.Reader("type_name")

@@ -57,6 +57,22 @@ Public Class ProductTests
                 F.MenuDel.PerformClick()
                 Assert.Equal(0, Sql("select count(*) from products"))
                 Assert.Empty(Rows(F.GridView1))
+
+                ' A search between the click and the update leaves the other products' rows alone.
+                Sql("insert into products(codeProduct,idType,nameProduct,checkPoint,unitProduct) values('P002','001','กระดาษ A4',0,'รีม')")
+                Sql("insert into products(codeProduct,idType,nameProduct,checkPoint,unitProduct) values('P003','002','ปากกาแดง',3,'ด้าม')")
+                Answer("%")
+                F.Button4.PerformClick()
+                CellClick(F.GridView1, 1)
+                Answer("แดง")
+                F.Button7.PerformClick()
+                F.TxtCheck.Text = "4"
+                Answer("Yes")
+                F.MenuUpdate.PerformClick()
+                Assert.Equal({"P003|ปากกาแดง|4|ด้าม"}, Rows(F.GridView1))
+                Sql("delete from products")
+                CellClick(F.GridView1, 0)
+                Assert.False(F.MenuDel.Enabled)
             End Sub)
     End Sub
 

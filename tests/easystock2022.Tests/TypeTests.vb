@@ -45,6 +45,18 @@ Public Class TypeTests
                 F.MenuDel.PerformClick()
                 Assert.Equal(0, Sql("select count(*) from product_type where type_id='001'"))
                 Assert.Equal({"002|ปากกาลูกลื่น"}, Rows(F.GridView1))
+
+                ' A search between the click and the delete leaves the other types' rows alone.
+                Sql("insert into product_type(type_id,type_name) values('003','ยางลบ')")
+                CellClick(F.GridView1, 0)
+                Answer("ยาง", "Yes")
+                F.Button7.PerformClick()
+                F.MenuDel.PerformClick()
+                Assert.Equal(0, Sql("select count(*) from product_type where type_id='002'"))
+                Assert.Equal({"003|ยางลบ"}, Rows(F.GridView1))
+                Sql("delete from product_type")
+                CellClick(F.GridView1, 0)
+                Assert.False(F.MenuDel.Enabled)
             End Sub)
     End Sub
 
