@@ -37,9 +37,7 @@ Public Class CachedRptOrder
     End Property
 
     Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
-        Dim rptDoc As RptOrder
-
-        rptDoc = New RptOrder
+        Dim rptDoc As New RptOrder
 
         rptDoc.Site = Me.Site
 
@@ -47,14 +45,10 @@ Public Class CachedRptOrder
     End Function
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-        Dim key As String
-
-        key = Nothing
         '
         ' The default is to return a null key, which causes the URL to be used as the cache key.
         '
-
-        Return key
+        Return Nothing
     End Function
 
 #End Region

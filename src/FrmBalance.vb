@@ -214,7 +214,6 @@ Public Class FrmBalance
     End Function
 
     Private Sub MenuSave_Click(sender As Object, e As EventArgs) Handles MenuSave.Click
-        Dim Msg As String
         ' The trial user number is refused before the registered number is checked.
         If TxtUserId.Text = "0000000" Then
             MsgBox("ไม่อนุญาตให้โปรแกรมทดลองใช้งานทำรายการ" & vbCrLf _
@@ -228,11 +227,9 @@ Public Class FrmBalance
         End If
         MsgBox("คำเตือน : กรุณาสำรองข้อมูลก่อนทำการยกยอดข้อมูล" & vbCrLf _
                & "(ข้อมูลบางส่วนอาจถูกลบทิ้งอย่างถาวร)", 48, "คำเตือน")
-        Msg = MsgBox("ยืนยันการบันทึกข้อมูล", vbYesNoCancel, "ยืนยัน")
-        ' 6 is vbYes. No and Cancel leave the data untouched. The delete comes first, and the
-        ' insert takes its values from the grid, not from the deleted rows; it runs only when the
-        ' delete went through.
-        If Msg = 6 Then
+        ' No and Cancel leave the data untouched. The delete comes first, and the insert takes its
+        ' values from the grid, not from the deleted rows; it runs only when the delete went through.
+        If MsgBox("ยืนยันการบันทึกข้อมูล", vbYesNoCancel, "ยืนยัน") = vbYes Then
             If DeleteData() Then InsertData()
         End If
     End Sub

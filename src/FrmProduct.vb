@@ -451,14 +451,14 @@ Public Class FrmProduct
         End If
 
         ' With YesNoCancel, only Yes saves; No and Cancel both leave the data as it was.
-        If CDbl(MsgBox("ยืนยันการบันทึกข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน")) = vbYes Then
+        If MsgBox("ยืนยันการบันทึกข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน") = vbYes Then
             Call InsertData()
 
         End If
     End Sub
 
     Private Sub BtnDel_Click(sender As Object, e As EventArgs)
-        If CDbl(MsgBox("ยืนยันการลบข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน")) = vbYes Then
+        If MsgBox("ยืนยันการลบข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน") = vbYes Then
             Call DeleteData()
 
         End If
@@ -508,7 +508,7 @@ Public Class FrmProduct
             Exit Sub
         End If
 
-        If CDbl(MsgBox("ยืนยันการแก้ไขข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน")) = vbYes Then
+        If MsgBox("ยืนยันการแก้ไขข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน") = vbYes Then
             Call UpdateData()
 
         End If
@@ -605,14 +605,14 @@ Public Class FrmProduct
             Exit Sub
         End If
 
-        If CDbl(MsgBox("ยืนยันการบันทึกข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน")) = vbYes Then
+        If MsgBox("ยืนยันการบันทึกข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน") = vbYes Then
             Call InsertData()
         End If
 
     End Sub
 
     Private Sub MenuDel_Click(sender As Object, e As EventArgs) Handles MenuDel.Click
-        If CDbl(MsgBox("ยืนยันการลบข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน")) = vbYes Then
+        If MsgBox("ยืนยันการลบข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน") = vbYes Then
             Call DeleteData()
 
         End If
@@ -661,7 +661,7 @@ Public Class FrmProduct
             Exit Sub
         End If
 
-        If CDbl(MsgBox("ยืนยันการแก้ไขข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน")) = vbYes Then
+        If MsgBox("ยืนยันการแก้ไขข้อมูล", MsgBoxStyle.YesNoCancel, "ยืนยัน") = vbYes Then
             Call UpdateData()
 
         End If
