@@ -226,7 +226,7 @@ Public Class FrmBalance
             Return
         End If
         MsgBox("คำเตือน : กรุณาสำรองข้อมูลก่อนทำการยกยอดข้อมูล" & vbCrLf _
-               & "(ข้อมูลบางส่วนอาจถูกลบทิ้งอย่างถาวร)", 48, "คำเตือน")
+               & "(ข้อมูลบางส่วนอาจถูกลบทิ้งอย่างถาวร)", vbExclamation, "คำเตือน")
         ' No and Cancel leave the data untouched. The delete comes first, and the insert takes its
         ' values from the grid, not from the deleted rows; it runs only when the delete went through.
         If MsgBox("ยืนยันการบันทึกข้อมูล", vbYesNoCancel, "ยืนยัน") = vbYes Then
@@ -274,7 +274,7 @@ Public Class FrmBalance
 
     Private Sub TxtDetailDoc_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDetailDoc.KeyPress
         ' Enter moves focus to the user number box.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TxtUserId.Focus()
         End If
     End Sub

@@ -243,7 +243,7 @@ Public Class FrmType
 
     Private Sub TxtTypeId_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtTypeId.KeyPress
         ' Pressing Enter moves focus to the name box.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TxtTypeName.Focus()
         End If
     End Sub

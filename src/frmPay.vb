@@ -298,28 +298,28 @@ Public Class FrmPay
     Private Sub TextBox3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox3.KeyPress
         ' Only digits, backspace and "." get through. Enter is swallowed here too, yet still moves
         ' focus to the add button.
-        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And Not (e.KeyChar = Chr(8)) And e.KeyChar <> "." Then
+        If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And Not (e.KeyChar = ControlChars.Back) And e.KeyChar <> "." Then
             e.Handled = True
         End If
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Button7.Focus()
         End If
     End Sub
 
     Private Sub TextBox2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDocRef.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TxtNameRef.Focus()
         End If
     End Sub
 
     Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtIdDoc.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TxtDocRef.Focus()
         End If
     End Sub
 
     Private Sub TextBox4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox4.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             Try
                 ShowProductPay(TextBox4.Text)
                 TextBox3.Focus()
@@ -395,7 +395,7 @@ Public Class FrmPay
 
 
     Private Sub TextBox11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDetailDoc.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             TextBox4.Focus()
         End If
 
@@ -535,7 +535,7 @@ Public Class FrmPay
     End Sub
 
     Private Sub TxtNameRef_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtNameRef.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' Tab order moves from the requester to the note field.
             SendKeys.Send("{TAB}")
         End If
