@@ -22,7 +22,7 @@ Public Class FrmBalance
         mySumOfAll = 0.0
         Conn1.MyConnect()
         Dim Sql As String = "select *from products order by codeProduct"
-        Dim SqlNum As Integer
+        Dim i As Integer
 
         Dim Cmd As New OdbcCommand(Sql, Conn1.MyTool)
         Conn1.Reader = Cmd.ExecuteReader
@@ -41,16 +41,16 @@ Public Class FrmBalance
                     myPrice = 0.0
                 End If
                 .RowCount = .RowCount + 1
-                .Rows(SqlNum).Cells(0).Value = Conn1.Reader.Item("codeProduct")
-                .Rows(SqlNum).Cells(1).Value = Conn1.Reader.Item("nameProduct")
+                .Rows(i).Cells(0).Value = Conn1.Reader.Item("codeProduct")
+                .Rows(i).Cells(1).Value = Conn1.Reader.Item("nameProduct")
                 ' The quantity is stored as formatted text. InsertData reads it back with CDbl, so
                 ' the saved amount depends on this format string.
-                .Rows(SqlNum).Cells(2).Value = Format(myIn, "#,###.00")
-                .Rows(SqlNum).Cells(3).Value = Conn1.Reader.Item("unitProduct")
-                .Rows(SqlNum).Cells(4).Value = myPrice
-                .Rows(SqlNum).Cells(5).Value = myIn * myPrice
-                mySumOfAll = mySumOfAll + CDbl(.Rows(SqlNum).Cells(5).Value)
-                SqlNum = SqlNum + 1
+                .Rows(i).Cells(2).Value = Format(myIn, "#,###.00")
+                .Rows(i).Cells(3).Value = Conn1.Reader.Item("unitProduct")
+                .Rows(i).Cells(4).Value = myPrice
+                .Rows(i).Cells(5).Value = myIn * myPrice
+                mySumOfAll = mySumOfAll + CDbl(.Rows(i).Cells(5).Value)
+                i = i + 1
             Loop
         End With
         Conn1.Reader.Close()
@@ -149,7 +149,7 @@ Public Class FrmBalance
     End Sub
 
     Sub InsertData()
-        Dim SqlNum As Integer
+        Dim i As Integer
         Try
             Conn1.MyConnect()
             Dim Cmd1 As New OdbcCommand("insert into stockDocument(idDoc,docDate,typeDoc,docRef,nameRef,detailDoc)" _
@@ -164,20 +164,20 @@ Public Class FrmBalance
             Conn1.Reader.Close()
             Conn1.MyTool.Close()
             Conn1.MyConnect()
-            Do While SqlNum < GridView1.RowCount
+            Do While i < GridView1.RowCount
                 ' Only products with a positive remaining quantity get an opening-balance line.
-                If GridView1.Rows(SqlNum).Cells(2).Value > 0 Then
+                If GridView1.Rows(i).Cells(2).Value > 0 Then
                     Dim Cmd2 As New OdbcCommand("insert into stockProduct(idDoc,codeProduct,unitIn,unitPrice)" _
                     & "values(?,?,?,?)", Conn1.MyTool)
                     Cmd2.Parameters.AddWithValue("@idDoc", TxtIdDoc.Text)
-                    Cmd2.Parameters.AddWithValue("@codeProduct", GridView1.Rows(SqlNum).Cells(0).Value)
-                    Cmd2.Parameters.AddWithValue("@unitIn", CDbl(GridView1.Rows(SqlNum).Cells(2).Value))
+                    Cmd2.Parameters.AddWithValue("@codeProduct", GridView1.Rows(i).Cells(0).Value)
+                    Cmd2.Parameters.AddWithValue("@unitIn", CDbl(GridView1.Rows(i).Cells(2).Value))
                     ' The average cost from Balance becomes the unit price of the opening stock.
-                    Cmd2.Parameters.AddWithValue("@unitPrice", GridView1.Rows(SqlNum).Cells(4).Value)
+                    Cmd2.Parameters.AddWithValue("@unitPrice", GridView1.Rows(i).Cells(4).Value)
                     Conn1.Reader = Cmd2.ExecuteReader
                     Conn1.Reader.Close()
                 End If
-                SqlNum = SqlNum + 1
+                i = i + 1
             Loop
             Conn1.Reader.Close()
             Conn1.MyTool.Close()

@@ -223,7 +223,7 @@ Public Class FrmProduct
         CmbType.Focus()
     End Sub
 
-    Private Sub product_type_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmProduct_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         FormNew()
     End Sub
 
@@ -251,7 +251,7 @@ Public Class FrmProduct
         End With
     End Sub
 
-    Private Sub ComboBox1_DropDown(sender As Object, e As EventArgs) Handles CmbType.DropDown
+    Private Sub CmbType_DropDown(sender As Object, e As EventArgs) Handles CmbType.DropDown
         DbConn.MyConnect()
         Dim MyString As String
 
@@ -304,14 +304,14 @@ Public Class FrmProduct
     End Sub
 
 
-    Private Sub ComboBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CmbType.KeyPress
+    Private Sub CmbType_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CmbType.KeyPress
         ' Pressing Enter moves focus in the order type, code, name, unit, alert level.
         If e.KeyChar = ControlChars.Cr Then
             TxtIdProduct.Focus()
         End If
     End Sub
 
-    Private Sub TextBox6_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCheck.KeyPress
+    Private Sub TxtCheck_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtCheck.KeyPress
         ' Only the keys 0 to 9 and Backspace get through, so the alert level is a whole number of
         ' zero or more. The label says 0 turns the alert off; otherwise the alert fires when the
         ' balance is at or below this value.
@@ -320,7 +320,7 @@ Public Class FrmProduct
         End If
     End Sub
 
-    Private Sub TextBox7_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtUnitProduct.KeyPress
+    Private Sub TxtUnitProduct_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtUnitProduct.KeyPress
         If e.KeyChar = ControlChars.Cr Then
             TxtCheck.Focus()
         End If
@@ -332,9 +332,9 @@ Public Class FrmProduct
         Try
 
             Mystring = "select *from products where codeProduct=?"
-            Dim myo As New OdbcCommand(Mystring, DbConn.MyTool)
-            myo.Parameters.AddWithValue("?", Myid)
-            DbConn.Reader = myo.ExecuteReader
+            Dim myCom As New OdbcCommand(Mystring, DbConn.MyTool)
+            myCom.Parameters.AddWithValue("?", Myid)
+            DbConn.Reader = myCom.ExecuteReader
             DbConn.Reader.Read()
 
             ' Any failure, including a code with no matching row, ends in the Catch and returns
@@ -355,9 +355,9 @@ Public Class FrmProduct
         Dim Mystring As String
         Try
             Mystring = "select *from products where codeProduct=?"
-            Dim myo As New OdbcCommand(Mystring, DbConn.MyTool)
-            myo.Parameters.AddWithValue("?", Myid)
-            DbConn.Reader = myo.ExecuteReader
+            Dim myCom As New OdbcCommand(Mystring, DbConn.MyTool)
+            myCom.Parameters.AddWithValue("?", Myid)
+            DbConn.Reader = myCom.ExecuteReader
             DbConn.Reader.Read()
 
             ShowTextUnit = CStr(DbConn.Reader.Item("unitProduct"))
@@ -378,9 +378,9 @@ Public Class FrmProduct
             ' This reads the product table by pro_id, not the products table used everywhere else
             ' on this form.
             Mystring = "select *from product where pro_id=?"  ' ตอนเช็ค ราคา/รหัส
-            Dim myo As New OdbcCommand(Mystring, DbConn.MyTool)
-            myo.Parameters.AddWithValue("?", Myid)
-            DbConn.Reader = myo.ExecuteReader
+            Dim myCom As New OdbcCommand(Mystring, DbConn.MyTool)
+            myCom.Parameters.AddWithValue("?", Myid)
+            DbConn.Reader = myCom.ExecuteReader
             DbConn.Reader.Read()
 
             ShowPrice = CStr(DbConn.Reader.Item("pro_price"))
@@ -397,13 +397,13 @@ Public Class FrmProduct
         ' "0.00" fallback) shows as ".00".
         ShowPrice = Format(CDbl(ShowPrice), "#,###.00")   '==== แสดงตัวเลข แบบมีคอมม่า ====
     End Function
-    Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtIdProduct.KeyPress
+    Private Sub TxtIdProduct_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtIdProduct.KeyPress
         If e.KeyChar = ControlChars.Cr Then
             TxtNameProduct.Focus()
         End If
     End Sub
 
-    Private Sub TextBox2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtNameProduct.KeyPress
+    Private Sub TxtNameProduct_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtNameProduct.KeyPress
         If e.KeyChar = ControlChars.Cr Then
             TxtUnitProduct.Focus()
         End If

@@ -205,7 +205,7 @@ Public Class FrmType
         End Try
         Return TypeId
     End Function
-    Private Sub product_type_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmType_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call FormNew()
     End Sub
 

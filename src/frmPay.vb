@@ -306,13 +306,13 @@ Public Class FrmPay
         End If
     End Sub
 
-    Private Sub TextBox2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDocRef.KeyPress
+    Private Sub TxtDocRef_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDocRef.KeyPress
         If e.KeyChar = ControlChars.Cr Then
             TxtNameRef.Focus()
         End If
     End Sub
 
-    Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtIdDoc.KeyPress
+    Private Sub TxtIdDoc_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtIdDoc.KeyPress
         If e.KeyChar = ControlChars.Cr Then
             TxtDocRef.Focus()
         End If
@@ -394,7 +394,7 @@ Public Class FrmPay
     End Sub
 
 
-    Private Sub TextBox11_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDetailDoc.KeyPress
+    Private Sub TxtDetailDoc_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TxtDetailDoc.KeyPress
         If e.KeyChar = ControlChars.Cr Then
             TextBox4.Focus()
         End If
