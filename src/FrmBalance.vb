@@ -24,7 +24,7 @@ Public Class FrmBalance
         Dim Sql As String = "select *from products order by codeProduct"
         Dim i As Integer
 
-        Dim Cmd As New OdbcCommand(Sql, Conn1.MyTool)
+        Dim Cmd As New OdbcCommand(Sql, Conn1.MyConnection)
         Conn1.Reader = Cmd.ExecuteReader
         With GridView1
             .Rows.Clear()
@@ -54,7 +54,7 @@ Public Class FrmBalance
             Loop
         End With
         Conn1.Reader.Close()
-        Conn1.MyTool.Close()
+        Conn1.MyConnection.Close()
         SumOfAll.Text = Format(mySumOfAll, "#,###.00")
     End Sub
 
@@ -72,16 +72,16 @@ Public Class FrmBalance
             Dim Sql As String = "SELECT stockDocument.docDate, stockProduct.codeProduct, stockProduct.unitIn, stockProduct.unitPrice, stockProduct.unitOut " &
                                 "FROM stockProduct INNER JOIN stockDocument ON stockProduct.idDoc = stockDocument.idDoc " &
                                 "WHERE (((stockProduct.codeProduct)=?)) AND ((stockDocument.docDate)<=#" & sDate & "#)"
-            Dim Cm As New OdbcCommand(Sql, Conn2.MyTool)
+            Dim Cm As New OdbcCommand(Sql, Conn2.MyConnection)
             Cm.Parameters.AddWithValue("@codeProduct", Myid)
             Conn2.Reader = Cm.ExecuteReader
             Do While Conn2.Reader.Read = True
                 Result += Conn2.Reader.Item("unitIn")
             Loop
             Conn2.Reader.Close()
-            Conn2.MyTool.Close()
+            Conn2.MyConnection.Close()
         Catch ex As Exception
-            Conn2.MyTool.Close()
+            Conn2.MyConnection.Close()
             Throw
         End Try
         Return Result
@@ -94,16 +94,16 @@ Public Class FrmBalance
             Dim Sql As String = "SELECT stockDocument.docDate, stockProduct.codeProduct, stockProduct.unitIn, stockProduct.unitPrice, stockProduct.unitOut " &
                                 "FROM stockProduct INNER JOIN stockDocument ON stockProduct.idDoc = stockDocument.idDoc " &
                                 "WHERE (((stockProduct.codeProduct)=?)) AND ((stockDocument.docDate)<=#" & sDate & "#)"
-            Dim Cm As New OdbcCommand(Sql, Conn2.MyTool)
+            Dim Cm As New OdbcCommand(Sql, Conn2.MyConnection)
             Cm.Parameters.AddWithValue("@codeProduct", Myid)
             Conn2.Reader = Cm.ExecuteReader
             Do While Conn2.Reader.Read = True
                 Result += Conn2.Reader.Item("unitOut")
             Loop
             Conn2.Reader.Close()
-            Conn2.MyTool.Close()
+            Conn2.MyConnection.Close()
         Catch ex As Exception
-            Conn2.MyTool.Close()
+            Conn2.MyConnection.Close()
             Throw
         End Try
         Return Result
@@ -116,16 +116,16 @@ Public Class FrmBalance
             Dim Sql As String = "SELECT stockDocument.docDate, stockProduct.codeProduct, stockProduct.unitIn, stockProduct.unitPrice, stockProduct.unitOut " &
                                 "FROM stockProduct INNER JOIN stockDocument ON stockProduct.idDoc = stockDocument.idDoc " &
                                 "WHERE (((stockProduct.codeProduct)=?)) AND ((stockDocument.docDate)<=#" & sDate & "#)"
-            Dim Cm As New OdbcCommand(Sql, Conn2.MyTool)
+            Dim Cm As New OdbcCommand(Sql, Conn2.MyConnection)
             Cm.Parameters.AddWithValue("@codeProduct", Myid)
             Conn2.Reader = Cm.ExecuteReader
             Do While Conn2.Reader.Read = True
                 Result += Conn2.Reader.Item("unitPrice") * Conn2.Reader.Item("unitIn")
             Loop
             Conn2.Reader.Close()
-            Conn2.MyTool.Close()
+            Conn2.MyConnection.Close()
         Catch ex As Exception
-            Conn2.MyTool.Close()
+            Conn2.MyConnection.Close()
             Throw
         End Try
         Return Result
@@ -136,7 +136,7 @@ Public Class FrmBalance
         Try
             Balance()
         Catch ex As Exception
-            Conn1.MyTool.Close()
+            Conn1.MyConnection.Close()
             MenuSave.Enabled = False
             MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
             Return
@@ -153,7 +153,7 @@ Public Class FrmBalance
         Try
             Conn1.MyConnect()
             Dim Cmd1 As New OdbcCommand("insert into stockDocument(idDoc,docDate,typeDoc,docRef,nameRef,detailDoc)" _
-            & "values(?,?,'รับ',?,?,?)", Conn1.MyTool)
+            & "values(?,?,'รับ',?,?,?)", Conn1.MyConnection)
             Cmd1.Parameters.AddWithValue("@idDoc", TxtIdDoc.Text)
             ' The new document is dated from DateTimePicker2, not from the cut-off date.
             Cmd1.Parameters.AddWithValue("@docDate", DateTimePicker2.Value.Date)
@@ -162,13 +162,13 @@ Public Class FrmBalance
             Cmd1.Parameters.AddWithValue("@detailDoc", TxtDetailDoc.Text)
             Conn1.Reader = Cmd1.ExecuteReader
             Conn1.Reader.Close()
-            Conn1.MyTool.Close()
+            Conn1.MyConnection.Close()
             Conn1.MyConnect()
             Do While i < GridView1.RowCount
                 ' Only products with a positive remaining quantity get an opening-balance line.
                 If GridView1.Rows(i).Cells(2).Value > 0 Then
                     Dim Cmd2 As New OdbcCommand("insert into stockProduct(idDoc,codeProduct,unitIn,unitPrice)" _
-                    & "values(?,?,?,?)", Conn1.MyTool)
+                    & "values(?,?,?,?)", Conn1.MyConnection)
                     Cmd2.Parameters.AddWithValue("@idDoc", TxtIdDoc.Text)
                     Cmd2.Parameters.AddWithValue("@codeProduct", GridView1.Rows(i).Cells(0).Value)
                     Cmd2.Parameters.AddWithValue("@unitIn", CDbl(GridView1.Rows(i).Cells(2).Value))
@@ -180,11 +180,11 @@ Public Class FrmBalance
                 i = i + 1
             Loop
             Conn1.Reader.Close()
-            Conn1.MyTool.Close()
+            Conn1.MyConnection.Close()
             MsgBox("บันทึกข้อมูลการยกยอดเรียบร้อยแล้ว", vbInformation, "ยืนยัน")
             FormNew()
         Catch ex As Exception
-            Conn1.MyTool.Close()
+            Conn1.MyConnection.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
         End Try
     End Sub
@@ -195,19 +195,19 @@ Public Class FrmBalance
     Private Function DeleteData() As Boolean
         Try
             Conn1.MyConnect()
-            Dim Cmd1 As New OdbcCommand("delete from stockDocument where docDate<=?", Conn1.MyTool)
+            Dim Cmd1 As New OdbcCommand("delete from stockDocument where docDate<=?", Conn1.MyConnection)
             Cmd1.Parameters.AddWithValue("@docDate", DateTimePicker1.Value.Date.AddDays(1).AddSeconds(-1))
             Conn1.Reader = Cmd1.ExecuteReader
             Conn1.Reader.Close()
-            Conn1.MyTool.Close()
+            Conn1.MyConnection.Close()
             Conn1.MyConnect()
-            Dim Cmd2 As New OdbcCommand("delete from stockProduct where idDoc not in (select idDoc from stockDocument)", Conn1.MyTool)
+            Dim Cmd2 As New OdbcCommand("delete from stockProduct where idDoc not in (select idDoc from stockDocument)", Conn1.MyConnection)
             Conn1.Reader = Cmd2.ExecuteReader
             Conn1.Reader.Close()
-            Conn1.MyTool.Close()
+            Conn1.MyConnection.Close()
             Return True
         Catch ex As Exception
-            Conn1.MyTool.Close()
+            Conn1.MyConnection.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
             Return False
         End Try

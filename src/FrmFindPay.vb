@@ -10,7 +10,7 @@ Public Class FrmFindPay
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         Dim i As Integer
         DbConn.MyConnect()
-        Dim Cmd As New OdbcCommand("select *from stockDocument where typeDoc=? and (idDoc like ? or nameRef like ?) order by idDoc", DbConn.MyTool)
+        Dim Cmd As New OdbcCommand("select *from stockDocument where typeDoc=? and (idDoc like ? or nameRef like ?) order by idDoc", DbConn.MyConnection)
         Cmd.Parameters.AddWithValue("@typeDoc", "จ่าย")
         Cmd.Parameters.AddWithValue("@idDoc", "%" & TextBox1.Text & "%")
         Cmd.Parameters.AddWithValue("@nameRef", "%" & TextBox1.Text & "%")
@@ -26,7 +26,7 @@ Public Class FrmFindPay
             End While
         End With
         DbConn.Reader.Close()
-        DbConn.MyTool.Close()
+        DbConn.MyConnection.Close()
     End Sub
 
     Private Sub GridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles GridView1.CellDoubleClick

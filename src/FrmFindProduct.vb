@@ -11,7 +11,7 @@ Public Class FrmFindProduct
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         Dim i As Integer
         DbConn.MyConnect()
-        Dim Cmd As New OdbcCommand("select *from products where codeProduct like ? or nameProduct like ? order by codeProduct", DbConn.MyTool)
+        Dim Cmd As New OdbcCommand("select *from products where codeProduct like ? or nameProduct like ? order by codeProduct", DbConn.MyConnection)
         Cmd.Parameters.AddWithValue("@codeProduct", "%" & TextBox1.Text & "%")
         Cmd.Parameters.AddWithValue("@nameProduct", "%" & TextBox1.Text & "%")
         DbConn.Reader = Cmd.ExecuteReader
@@ -29,7 +29,7 @@ Public Class FrmFindProduct
             End While
         End With
         DbConn.Reader.Close()
-        DbConn.MyTool.Close()
+        DbConn.MyConnection.Close()
     End Sub
 
     Private Sub GridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles GridView1.CellDoubleClick

@@ -31,7 +31,7 @@ Public Class FrmProduct
             "?," & _
             "?)"
 
-            Dim MyCommand As New OdbcCommand(MyString, DbConn.MyTool)
+            Dim MyCommand As New OdbcCommand(MyString, DbConn.MyConnection)
             ' The stored type id is the first three characters of the combo text "type_id :
             ' type_name", so this assumes three-character ids; an item "12 : Paper" would give "12
             ' " with a trailing space.
@@ -42,7 +42,7 @@ Public Class FrmProduct
             MyCommand.Parameters.AddWithValue("?", TxtUnitProduct.Text)
             DbConn.Reader = MyCommand.ExecuteReader
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
 
             ' The new grid row is built from the text boxes, so this must run before FormNew
             ' clears them.
@@ -50,7 +50,7 @@ Public Class FrmProduct
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
         End Try
     End Sub
@@ -68,7 +68,7 @@ Public Class FrmProduct
             "unitProduct=?" & _
             " where codeProduct=?"
 
-            Dim myCom As New OdbcCommand(MyString, DbConn.MyTool)
+            Dim myCom As New OdbcCommand(MyString, DbConn.MyConnection)
             myCom.Parameters.AddWithValue("?", Mid(CmbType.Text, 1, 3))
             myCom.Parameters.AddWithValue("?", TxtNameProduct.Text)
             myCom.Parameters.AddWithValue("?", TxtCheck.Text)
@@ -78,7 +78,7 @@ Public Class FrmProduct
             myCom.Parameters.AddWithValue("?", TxtIdProduct.Text)
             DbConn.Reader = myCom.ExecuteReader
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
 
             ' As in InsertData, EditGrid reads the boxes and SelectRow before FormNew wipes the
             ' boxes.
@@ -86,7 +86,7 @@ Public Class FrmProduct
             MsgBox("แก้ไขข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
         End Try
     End Sub
@@ -99,11 +99,11 @@ Public Class FrmProduct
 
             myString = "delete from products where codeProduct=?"
 
-            Dim myCom As New OdbcCommand(myString, DbConn.MyTool)
+            Dim myCom As New OdbcCommand(myString, DbConn.MyConnection)
             myCom.Parameters.AddWithValue("?", TxtIdProduct.Text)
             DbConn.Reader = myCom.ExecuteReader
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
 
             ' DelGrid removes the loaded product's row, picked by the last CellClick or found again
             ' by a later search.
@@ -111,7 +111,7 @@ Public Class FrmProduct
             MsgBox("ลบข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
         End Try
     End Sub
@@ -146,7 +146,7 @@ Public Class FrmProduct
 
         End If
 
-        Dim myCom As New OdbcCommand(MyString, DbConn.MyTool)
+        Dim myCom As New OdbcCommand(MyString, DbConn.MyConnection)
         ' The input is wrapped in % on both sides, so a match can fall anywhere in the field.
         ' Typing just % gives "%%%", which lists every record.
         myCom.Parameters.AddWithValue("?", "%" & MyInput & "%")
@@ -177,7 +177,7 @@ Public Class FrmProduct
         End With
 
         DbConn.Reader.Close()
-        DbConn.MyTool.Close()
+        DbConn.MyConnection.Close()
 
         ' This is checked after the loop, so the message shows only when the search returned no
         ' rows at all.
@@ -257,7 +257,7 @@ Public Class FrmProduct
 
         MyString = "select *from product_type order by type_id"
 
-        Dim MyCommand As New OdbcCommand(MyString, DbConn.MyTool)
+        Dim MyCommand As New OdbcCommand(MyString, DbConn.MyConnection)
         DbConn.Reader = MyCommand.ExecuteReader
 
         With CmbType
@@ -273,7 +273,7 @@ Public Class FrmProduct
         End With
 
         DbConn.Reader.Close()
-        DbConn.MyTool.Close()
+        DbConn.MyConnection.Close()
     End Sub
 
     Private Sub ShowType(ByVal MyId)
@@ -281,7 +281,7 @@ Public Class FrmProduct
         Dim MyString As String
 
         MyString = "select *from product_type where type_id=?"
-        Dim MyCommand As New OdbcCommand(MyString, DbConn.MyTool)
+        Dim MyCommand As New OdbcCommand(MyString, DbConn.MyConnection)
         MyCommand.Parameters.AddWithValue("?", MyId)
         DbConn.Reader = MyCommand.ExecuteReader
 
@@ -298,7 +298,7 @@ Public Class FrmProduct
         End With
 
         DbConn.Reader.Close()
-        DbConn.MyTool.Close()
+        DbConn.MyConnection.Close()
 
 
     End Sub
@@ -332,7 +332,7 @@ Public Class FrmProduct
         Try
 
             Mystring = "select *from products where codeProduct=?"
-            Dim myCom As New OdbcCommand(Mystring, DbConn.MyTool)
+            Dim myCom As New OdbcCommand(Mystring, DbConn.MyConnection)
             myCom.Parameters.AddWithValue("?", Myid)
             DbConn.Reader = myCom.ExecuteReader
             DbConn.Reader.Read()
@@ -343,10 +343,10 @@ Public Class FrmProduct
 
 
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
 
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             ShowName = ""
         End Try
     End Function
@@ -355,7 +355,7 @@ Public Class FrmProduct
         Dim Mystring As String
         Try
             Mystring = "select *from products where codeProduct=?"
-            Dim myCom As New OdbcCommand(Mystring, DbConn.MyTool)
+            Dim myCom As New OdbcCommand(Mystring, DbConn.MyConnection)
             myCom.Parameters.AddWithValue("?", Myid)
             DbConn.Reader = myCom.ExecuteReader
             DbConn.Reader.Read()
@@ -363,10 +363,10 @@ Public Class FrmProduct
             ShowTextUnit = CStr(DbConn.Reader.Item("unitProduct"))
 
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
 
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             ShowTextUnit = ""
         End Try
     End Function
@@ -378,7 +378,7 @@ Public Class FrmProduct
             ' This reads the product table by pro_id, not the products table used everywhere else
             ' on this form.
             Mystring = "select *from product where pro_id=?"  ' ตอนเช็ค ราคา/รหัส
-            Dim myCom As New OdbcCommand(Mystring, DbConn.MyTool)
+            Dim myCom As New OdbcCommand(Mystring, DbConn.MyConnection)
             myCom.Parameters.AddWithValue("?", Myid)
             DbConn.Reader = myCom.ExecuteReader
             DbConn.Reader.Read()
@@ -386,10 +386,10 @@ Public Class FrmProduct
             ShowPrice = CStr(DbConn.Reader.Item("pro_price"))
 
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
 
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             ShowPrice = "0.00"
         End Try
 
@@ -535,7 +535,7 @@ Public Class FrmProduct
 
             MyString = "select *from products where codeProduct=?"
 
-            Dim MyCommand As New OdbcCommand(MyString, DbConn.MyTool)
+            Dim MyCommand As New OdbcCommand(MyString, DbConn.MyConnection)
             ' The record is reloaded by the code in the first column, so the boxes show the stored
             ' values, including idType, which the grid does not hold.
             MyCommand.Parameters.AddWithValue("?", GridView1.Rows(e.RowIndex).Cells(0).Value)
@@ -543,7 +543,7 @@ Public Class FrmProduct
             ' A row whose record is gone loads nothing.
             If Not DbConn.Reader.Read() Then
                 DbConn.Reader.Close()
-                DbConn.MyTool.Close()
+                DbConn.MyConnection.Close()
                 Exit Sub
             End If
 
@@ -556,7 +556,7 @@ Public Class FrmProduct
             Call ShowType(DbConn.Reader.Item("idType"))
 
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
 
             ' Locking the code keeps update and delete pointed at the record that was loaded.
             TxtIdProduct.ReadOnly = True

@@ -9,14 +9,14 @@ Public Class FrmSetting
     Public Function ReadRegister() As Register
         Try
             DbConn.MyConnect()
-            Dim Cmd As New OdbcCommand("select UserId,FullName from register", DbConn.MyTool)
+            Dim Cmd As New OdbcCommand("select UserId,FullName from register", DbConn.MyConnection)
             DbConn.Reader = Cmd.ExecuteReader
             ReadRegister = Nothing
             If DbConn.Reader.Read Then
                 ReadRegister = New Register With {.UserId = CStr(DbConn.Reader("UserId")), .FullName = CStr(DbConn.Reader("FullName"))}
             End If
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
         Catch ex As Exception
             ReadRegister = Nothing
         End Try

@@ -33,14 +33,14 @@ Public Class FrmType
             DbConn.MyConnect()
             Dim Sql As String
             Sql = "insert into product_type(type_id,type_name)values(?,?)"
-            Dim Comm As New OdbcCommand(Sql, DbConn.MyTool)
+            Dim Comm As New OdbcCommand(Sql, DbConn.MyConnection)
             ' ODBC binds ? markers by position, not by parameter name, so the order these are
             ' added must match the order of the markers in the SQL.
             Comm.Parameters.AddWithValue("@type_id", TxtTypeId.Text)
             Comm.Parameters.AddWithValue("@type_name", TxtTypeName.Text)
             DbConn.Reader = Comm.ExecuteReader()
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             ' AddGrid reads the text boxes, so it must run before FormNew clears them and writes
             ' the next id.
             AddGrid()
@@ -48,7 +48,7 @@ Public Class FrmType
             FormNew()
             TxtTypeId.Text = AutoId()
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
         End Try
     End Sub
@@ -77,19 +77,19 @@ Public Class FrmType
             Dim Sql As String
             Sql = "update product_type set type_name=? where type_id=?"
 
-            Dim Comm As New OdbcCommand(Sql, DbConn.MyTool)
+            Dim Comm As New OdbcCommand(Sql, DbConn.MyConnection)
             ' type_name is added first because its ? comes before the type_id ? in this statement.
             Comm.Parameters.AddWithValue("@type_name", TxtTypeName.Text)
             Comm.Parameters.AddWithValue("@type_id", TxtTypeId.Text)
             DbConn.Reader = Comm.ExecuteReader()
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             ' EditGrid also reads the text boxes, so it must run before FormNew.
             EditGrid()
             MsgBox("แก้ไขข้อมูลเรียบร้อยแล้ว", vbInformation, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
         End Try
     End Sub
@@ -100,16 +100,16 @@ Public Class FrmType
             DbConn.MyConnect()
             Dim Sql As String
             Sql = "delete from product_type where type_id=?"
-            Dim Comm As New OdbcCommand(Sql, DbConn.MyTool)
+            Dim Comm As New OdbcCommand(Sql, DbConn.MyConnection)
             Comm.Parameters.AddWithValue("@type_id", TxtTypeId.Text)
             DbConn.Reader = Comm.ExecuteReader()
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             DelGrid()
             MsgBox("ลบข้อมูลเรียบร้อยแล้ว", vbInformation, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, vbInformation, "ตรวจสอบ")
         End Try
     End Sub
@@ -132,7 +132,7 @@ Public Class FrmType
         ElseIf SearchBy = "name" Then
             Sql = "select *from product_type where type_name like ?"
         End If
-        Dim Comm As New OdbcCommand(Sql, DbConn.MyTool)
+        Dim Comm As New OdbcCommand(Sql, DbConn.MyConnection)
         ' The input is wrapped in % on both sides, so any part of the id or name matches, and
         ' typing % alone lists every row.
         Comm.Parameters.AddWithValue("@search", "%" & MyInput & "%")
@@ -153,7 +153,7 @@ Public Class FrmType
             End While
         End With
         DbConn.Reader.Close()
-        DbConn.MyTool.Close()
+        DbConn.MyConnection.Close()
 
         ' This also runs when a search returns nothing, leaving the grid empty.
         If GridView1.RowCount <= 0 Then
@@ -190,7 +190,7 @@ Public Class FrmType
             ' Only the first row is read, so the descending numeric order is what makes it the
             ' highest id, "1000" above "999".
             Sql = "select *from product_type order by type_id+0 desc"
-            Dim Comm As New OdbcCommand(Sql, DbConn.MyTool)
+            Dim Comm As New OdbcCommand(Sql, DbConn.MyConnection)
             DbConn.Reader = Comm.ExecuteReader()
             DbConn.Reader.Read()
             ' Takes the row with the highest type_id and adds 1, zero-padded to at least three
@@ -198,9 +198,9 @@ Public Class FrmType
             ' table has no row to read, so the read throws and the Catch returns "001".
             TypeId = Format(DbConn.Reader("type_id") + 1, "000")
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             TypeId = "001"
         End Try
         Return TypeId
@@ -254,7 +254,7 @@ Public Class FrmType
             DbConn.MyConnect()
             Dim Sql As String
             Sql = "select *from product_type where type_id=?"
-            Dim Comm As New OdbcCommand(Sql, DbConn.MyTool)
+            Dim Comm As New OdbcCommand(Sql, DbConn.MyConnection)
             ' The record is reloaded from the database by the id in the clicked row, not copied
             ' from the grid cells.
             Comm.Parameters.AddWithValue("@type_id", GridView1.Rows(e.RowIndex).Cells(0).Value)
@@ -262,14 +262,14 @@ Public Class FrmType
             ' A row whose record is gone loads nothing.
             If Not DbConn.Reader.Read() Then
                 DbConn.Reader.Close()
-                DbConn.MyTool.Close()
+                DbConn.MyConnection.Close()
                 Exit Sub
             End If
 
             TxtTypeId.Text = DbConn.Reader("type_id")
             TxtTypeName.Text = DbConn.Reader("type_name")
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             TxtTypeId.ReadOnly = True
             ' While a row is selected only edit and delete are enabled; FormNew switches back to
             ' save only.

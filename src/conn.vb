@@ -1,18 +1,18 @@
 Imports System.Data.Odbc
 Public Class conn
-    Public MyConn As String
-    Public MyTool As OdbcConnection
+    Public MyConnString As String
+    Public MyConnection As OdbcConnection
     Public Reader As OdbcDataReader
     Public MyCmd As New OdbcCommand
-    Public App_path As String
+    Public DbPath As String
     Public MyAppPath As String
 
     Public Sub MyConnect()
-        App_path = Application.StartupPath & "\stock2022.accdb"
-        MyConn = "Driver={Microsoft Access Driver (*.mdb, *.accdb)};Dbq=" & App_path & ";Uid=Admin;Pwd=;"
-        MyTool = New OdbcConnection(MyConn)
-        ' MyTool stays Nothing until this runs, so callers must call MyConnect before using it.
-        MyTool.Open()
+        DbPath = Application.StartupPath & "\stock2022.accdb"
+        MyConnString = "Driver={Microsoft Access Driver (*.mdb, *.accdb)};Dbq=" & DbPath & ";Uid=Admin;Pwd=;"
+        MyConnection = New OdbcConnection(MyConnString)
+        ' MyConnection stays Nothing until this runs, so callers must call MyConnect before using it.
+        MyConnection.Open()
 
     End Sub
     Public Function ServerName()

@@ -24,21 +24,21 @@ Public Class FrmPay
             ' withdrawal slips, and AutoId and AddItemType filter on the same literal. ODBC binds
             ' "?" by position and ignores parameter names, so Add order must match placeholder
             ' order.
-            Cmd = New OdbcCommand("insert into stockDocument(idDoc,docDate,typeDoc,docRef,nameRef,detailDoc)values(?,'" & Format(DateTimePicker1.Value, "dd/MM/yyyy") & "','จ่าย',?,?,?)", DbConn.MyTool)
+            Cmd = New OdbcCommand("insert into stockDocument(idDoc,docDate,typeDoc,docRef,nameRef,detailDoc)values(?,'" & Format(DateTimePicker1.Value, "dd/MM/yyyy") & "','จ่าย',?,?,?)", DbConn.MyConnection)
             Cmd.Parameters.AddWithValue("@idDoc", TxtIdDoc.Text)
             Cmd.Parameters.AddWithValue("@docRef", TxtDocRef.Text)
             Cmd.Parameters.AddWithValue("@nameRef", TxtNameRef.Text)
             Cmd.Parameters.AddWithValue("@detailDoc", TxtDetailDoc.Text)
             DbConn.Reader = Cmd.ExecuteReader
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
 
             DbConn.MyConnect()
             ' Each grid row becomes one stockProduct line. Cells(0) holds the code and Cells(2)
             ' the quantity text from AddGrid, which CDbl reads back, e.g. "1,234.50" becomes
             ' 1234.5.
             While i < GridView1.RowCount
-                Dim Cmd2 As New OdbcCommand("insert into stockProduct(idDoc,codeProduct,unitOut)values(?,?,?)", DbConn.MyTool)
+                Dim Cmd2 As New OdbcCommand("insert into stockProduct(idDoc,codeProduct,unitOut)values(?,?,?)", DbConn.MyConnection)
                 Cmd2.Parameters.AddWithValue("@idDoc", TxtIdDoc.Text)
                 Cmd2.Parameters.AddWithValue("@codeProduct", CStr(GridView1.Rows(i).Cells(0).Value))
                 Cmd2.Parameters.AddWithValue("@unitOut", CDbl(GridView1.Rows(i).Cells(2).Value))
@@ -47,11 +47,11 @@ Public Class FrmPay
                 i += 1
             End While
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งเตือน")
             Return True
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
             Return False
         End Try
@@ -66,27 +66,27 @@ Public Class FrmPay
         Try
             DbConn.MyConnect()
             ' Positional order here is docRef, nameRef, detailDoc, then idDoc for the WHERE.
-            Cmd = New OdbcCommand("update stockDocument set docDate='" & Format(DateTimePicker1.Value, "dd/MM/yyyy") & "',docRef=?,nameRef=?,detailDoc=? where idDoc=?", DbConn.MyTool)
+            Cmd = New OdbcCommand("update stockDocument set docDate='" & Format(DateTimePicker1.Value, "dd/MM/yyyy") & "',docRef=?,nameRef=?,detailDoc=? where idDoc=?", DbConn.MyConnection)
             Cmd.Parameters.AddWithValue("@docRef", TxtDocRef.Text)
             Cmd.Parameters.AddWithValue("@nameRef", TxtNameRef.Text)
             Cmd.Parameters.AddWithValue("@detailDoc", TxtDetailDoc.Text)
             Cmd.Parameters.AddWithValue("@idDoc", TxtIdDoc.Text)
             DbConn.Reader = Cmd.ExecuteReader
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
 
             ' Old lines are deleted before reinsertion, so rows removed from the grid disappear
             ' from the slip.
             DbConn.MyConnect()
-            Cmd1 = New OdbcCommand("delete from stockProduct where idDoc=?", DbConn.MyTool)
+            Cmd1 = New OdbcCommand("delete from stockProduct where idDoc=?", DbConn.MyConnection)
             Cmd1.Parameters.AddWithValue("@idDoc", TxtIdDoc.Text)
             DbConn.Reader = Cmd1.ExecuteReader
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
 
             DbConn.MyConnect()
             While i < GridView1.RowCount
-                Dim Cmd2 As New OdbcCommand("insert into stockProduct(idDoc,codeProduct,unitOut)values(?,?,?)", DbConn.MyTool)
+                Dim Cmd2 As New OdbcCommand("insert into stockProduct(idDoc,codeProduct,unitOut)values(?,?,?)", DbConn.MyConnection)
                 Cmd2.Parameters.AddWithValue("@idDoc", TxtIdDoc.Text)
                 Cmd2.Parameters.AddWithValue("@codeProduct", CStr(GridView1.Rows(i).Cells(0).Value))
                 Cmd2.Parameters.AddWithValue("@unitOut", CDbl(GridView1.Rows(i).Cells(2).Value))
@@ -95,10 +95,10 @@ Public Class FrmPay
                 i += 1
             End While
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("แก้ไขข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "ยืนยัน")
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
         End Try
     End Sub
@@ -109,22 +109,22 @@ Public Class FrmPay
     Private Sub DeleteData()
         Try
             DbConn.MyConnect()
-            Dim Cmd As New OdbcCommand("delete from stockDocument where idDoc=?", DbConn.MyTool)
+            Dim Cmd As New OdbcCommand("delete from stockDocument where idDoc=?", DbConn.MyConnection)
             Cmd.Parameters.AddWithValue("@idDoc", TxtIdDoc.Text)
             DbConn.Reader = Cmd.ExecuteReader
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
 
             DbConn.MyConnect()
-            Dim Cmd1 As New OdbcCommand("delete from stockProduct where idDoc=?", DbConn.MyTool)
+            Dim Cmd1 As New OdbcCommand("delete from stockProduct where idDoc=?", DbConn.MyConnection)
             Cmd1.Parameters.AddWithValue("@idDoc", TxtIdDoc.Text)
             DbConn.Reader = Cmd1.ExecuteReader
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("ลบข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งเตือน")
             FormNew()
         Catch ex As Exception
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             MsgBox("กรุณาตรวจสอบ " & ex.Message, MsgBoxStyle.Information, "ตรวจสอบ")
         End Try
     End Sub
@@ -161,16 +161,16 @@ Public Class FrmPay
         Try
             DbConn.MyConnect()
             Dim mySql = "select *from stockDocument where typeDoc='จ่าย' order by idDoc desc"
-            Dim Cmd = New OdbcCommand(mySql, DbConn.MyTool)
+            Dim Cmd = New OdbcCommand(mySql, DbConn.MyConnection)
             DbConn.Reader = Cmd.ExecuteReader
             DbConn.Reader.Read()
             NewId = Format(CDbl(Mid(CStr(DbConn.Reader("idDoc")), 3)) + 1, "PA00000000")
             DbConn.Reader.Close()
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
         Catch ex As Exception
             ' With no withdrawal slip, reading the empty result throws, so the sequence starts
             ' here.
-            DbConn.MyTool.Close()
+            DbConn.MyConnection.Close()
             NewId = "PA00000001"
         End Try
         Return NewId
@@ -251,7 +251,7 @@ Public Class FrmPay
     Public Sub ShowData(MyId)
         DbConn.MyConnect()
         Dim mySql = "Select *from stockDocument where idDoc=?"
-        Dim Cmd = New OdbcCommand(mySql, DbConn.MyTool)
+        Dim Cmd = New OdbcCommand(mySql, DbConn.MyConnection)
         Cmd.Parameters.AddWithValue("@idDoc", CStr(MyId))
         DbConn.Reader = Cmd.ExecuteReader
         DbConn.Reader.Read()
@@ -261,12 +261,12 @@ Public Class FrmPay
         TxtNameRef.Text = CStr(DbConn.Reader("nameRef"))
         TxtDetailDoc.Text = CStr(DbConn.Reader("detailDoc"))
         DbConn.Reader.Close()
-        DbConn.MyTool.Close()
+        DbConn.MyConnection.Close()
 
         DbConn.MyConnect()
         Dim i As Integer
         Dim mySql2 = "select *from stockProduct where idDoc=?"
-        Dim Cmd2 = New OdbcCommand(mySql2, DbConn.MyTool)
+        Dim Cmd2 = New OdbcCommand(mySql2, DbConn.MyConnection)
         Cmd2.Parameters.AddWithValue("@idDoc", CStr(MyId))
         DbConn.Reader = Cmd2.ExecuteReader
         With GridView1
@@ -281,7 +281,7 @@ Public Class FrmPay
             End While
         End With
         DbConn.Reader.Close()
-        DbConn.MyTool.Close()
+        DbConn.MyConnection.Close()
         MenuSave.Enabled = False
         MenuDel.Enabled = True
         MenuUpdate.Enabled = True
@@ -339,14 +339,14 @@ Public Class FrmPay
     Private Sub ShowProductPay(myId)
         DbConn.MyConnect()
         Dim mySql = "SELECT products.codeProduct, products.nameProduct,products.unitProduct, Sum(stockProduct.unitIn) AS SumOfunitIn, Sum(stockProduct.unitPrice) AS SumOfunitPrice, Sum(stockProduct.unitOut) AS SumOfunitOut FROM products INNER JOIN stockProduct ON products.codeProduct = stockProduct.codeProduct GROUP BY products.codeProduct, products.nameProduct,products.unitProduct HAVING (((products.codeProduct) = ?)) "
-        Dim Cmd = New OdbcCommand(mySql, DbConn.MyTool)
+        Dim Cmd = New OdbcCommand(mySql, DbConn.MyConnection)
         Cmd.Parameters.AddWithValue("@codeProduct", CStr(myId))
         DbConn.Reader = Cmd.ExecuteReader
         DbConn.Reader.Read()
         TextBox5.Text = CStr(DbConn.Reader("nameProduct"))
         TextBox6.Text = CStr(DbConn.Reader("unitProduct"))
         DbConn.Reader.Close()
-        DbConn.MyTool.Close()
+        DbConn.MyConnection.Close()
     End Sub
 
     ''' <summary>
@@ -364,12 +364,12 @@ Public Class FrmPay
     Function checkDemo()
         DbConn.MyConnect()
         Dim mySql = "select count(*) as mycount from stockDocument"
-        Dim Cmd = New OdbcCommand(mySql, DbConn.MyTool)
+        Dim Cmd = New OdbcCommand(mySql, DbConn.MyConnection)
         DbConn.Reader = Cmd.ExecuteReader
         DbConn.Reader.Read()
         Dim r As Integer = DbConn.Reader("mycount")
         DbConn.Reader.Close()
-        DbConn.MyTool.Close()
+        DbConn.MyConnection.Close()
         Return r
 
     End Function
@@ -379,7 +379,7 @@ Public Class FrmPay
         DbConn.MyConnect()
         ' Grouping lists each withdrawal requester once.
         Dim mySql = "select nameRef from stockDocument where typeDoc='จ่าย' group by nameRef"
-        Dim Cmd = New OdbcCommand(mySql, DbConn.MyTool)
+        Dim Cmd = New OdbcCommand(mySql, DbConn.MyConnection)
         DbConn.Reader = Cmd.ExecuteReader
         With TxtNameRef
             .AutoCompleteCustomSource.Clear()
@@ -389,7 +389,7 @@ Public Class FrmPay
         End With
 
         DbConn.Reader.Close()
-        DbConn.MyTool.Close()
+        DbConn.MyConnection.Close()
 
     End Sub
 
@@ -562,7 +562,7 @@ Public Class FrmPay
         Conn2.MyConnect()
         Try
             Dim Sql = "SELECT stockDocument.docDate, stockProduct.codeProduct, stockProduct.unitIn, stockProduct.unitPrice, stockProduct.unitOut FROM stockProduct INNER JOIN stockDocument ON stockProduct.idDoc = stockDocument.idDoc WHERE (((stockProduct.codeProduct)=?)) AND ((stockDocument.docDate)<=#" & mydateFormat & "#)"
-            Dim Cmd = New OdbcCommand(Sql, Conn2.MyTool)
+            Dim Cmd = New OdbcCommand(Sql, Conn2.MyConnection)
             Cmd.Parameters.AddWithValue("@codeProduct", CStr(Myid))
             Conn2.Reader = Cmd.ExecuteReader
             While Conn2.Reader.Read
@@ -571,10 +571,10 @@ Public Class FrmPay
             End While
             UnitTotalOut = UnitSumIn - UnitSumOut
             Conn2.Reader.Close()
-            Conn2.MyTool.Close()
+            Conn2.MyConnection.Close()
 
         Catch ex As Exception
-            Conn2.MyTool.Close()
+            Conn2.MyConnection.Close()
             UnitTotalOut = 0
         End Try
         Return UnitTotalOut

@@ -125,12 +125,12 @@ Public Module Program
     Public Function Sql(ByVal Statement As String, ParamArray Values As Object()) As Object
         Dim Db As New conn
         Db.MyConnect()
-        Dim Cmd As New OdbcCommand(Statement, Db.MyTool)
+        Dim Cmd As New OdbcCommand(Statement, Db.MyConnection)
         For Each Value In Values
             Cmd.Parameters.AddWithValue("?", Value)
         Next
         Sql = Cmd.ExecuteScalar()
-        Db.MyTool.Close()
+        Db.MyConnection.Close()
     End Function
 
     ''' <summary>The report that FrmReports shows inside the main menu.</summary>
