@@ -179,7 +179,6 @@ Public Class FrmBalance
                 End If
                 i = i + 1
             Loop
-            Conn1.Reader.Close()
             Conn1.MyConnection.Close()
             MsgBox("บันทึกข้อมูลการยกยอดเรียบร้อยแล้ว", vbInformation, "ยืนยัน")
             FormNew()

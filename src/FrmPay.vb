@@ -46,7 +46,6 @@ Public Class FrmPay
                 DbConn.Reader.Close()
                 i += 1
             End While
-            DbConn.Reader.Close()
             DbConn.MyConnection.Close()
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "แจ้งเตือน")
             Return True
@@ -94,7 +93,6 @@ Public Class FrmPay
                 DbConn.Reader.Close()
                 i += 1
             End While
-            DbConn.Reader.Close()
             DbConn.MyConnection.Close()
             MsgBox("แก้ไขข้อมูลเรียบร้อยแล้ว", MsgBoxStyle.Information, "ยืนยัน")
         Catch ex As Exception
